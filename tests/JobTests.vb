@@ -12,7 +12,7 @@ Public Class JobTests
             Assert.False(first.WaitForExit(8000))
             Assert.True(Process.Start(start).WaitForExit(30000))
         Finally
-            first.Kill()
+            If Not first.HasExited Then first.Kill()
         End Try
     End Sub
 
