@@ -11,7 +11,6 @@ Partial Public NotInheritable Class SplashScreen2
         End If
 
         Version.Text = "{2008}.{05:15}"
-        ApplicationTitle.Text = "华晶桌面图标精灵"
         Copyright.Text = My.Application.Info.Copyright
     End Sub
 

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports Xunit
 Imports brimemex
 
@@ -20,7 +21,7 @@ Public Class JobTests
     Public Sub SplashShowsTitleVersionAndCopyright()
         Using splash As New SplashScreen2
             splash.Show()
-            Assert.Equal("华晶桌面图标精灵", splash.ApplicationTitle.Text)
+            Assert.Equal(GetType(main).Assembly.GetCustomAttribute(Of AssemblyTitleAttribute)().Title, splash.ApplicationTitle.Text)
             Assert.Equal("{2008}.{05:15}", splash.Version.Text)
             Assert.Equal("版权：peltavan&华晶科技 所有", splash.Copyright.Text)
         End Using
