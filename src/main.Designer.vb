@@ -2,79 +2,79 @@
 Partial Class main
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TypeNameLabel As System.Windows.Forms.Label
+    Friend WithEvents TypeNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ItemPathLabel As System.Windows.Forms.Label
+    Friend WithEvents ItemPathTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ListFileLabel As System.Windows.Forms.Label
+    Friend WithEvents ListFileTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AddButton As System.Windows.Forms.Button
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Label1 = New System.Windows.Forms.Label
-        Me.TextBox1 = New System.Windows.Forms.TextBox
-        Me.Label2 = New System.Windows.Forms.Label
-        Me.TextBox2 = New System.Windows.Forms.TextBox
-        Me.Label3 = New System.Windows.Forms.Label
-        Me.TextBox3 = New System.Windows.Forms.TextBox
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.TypeNameLabel = New System.Windows.Forms.Label
+        Me.TypeNameTextBox = New System.Windows.Forms.TextBox
+        Me.ItemPathLabel = New System.Windows.Forms.Label
+        Me.ItemPathTextBox = New System.Windows.Forms.TextBox
+        Me.ListFileLabel = New System.Windows.Forms.Label
+        Me.ListFileTextBox = New System.Windows.Forms.TextBox
+        Me.AddButton = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
-        'Label1
+        'TypeNameLabel
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(12, 15)
-        Me.Label1.Text = "类型："
+        Me.TypeNameLabel.AutoSize = True
+        Me.TypeNameLabel.Location = New System.Drawing.Point(12, 15)
+        Me.TypeNameLabel.Text = "类型："
         '
-        'TextBox1
+        'TypeNameTextBox
         '
-        Me.TextBox1.Location = New System.Drawing.Point(60, 12)
-        Me.TextBox1.Size = New System.Drawing.Size(300, 21)
-        Me.TextBox1.TabIndex = 0
+        Me.TypeNameTextBox.Location = New System.Drawing.Point(60, 12)
+        Me.TypeNameTextBox.Size = New System.Drawing.Size(300, 21)
+        Me.TypeNameTextBox.TabIndex = 0
         '
-        'Label2
+        'ItemPathLabel
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(12, 42)
-        Me.Label2.Text = "路径："
+        Me.ItemPathLabel.AutoSize = True
+        Me.ItemPathLabel.Location = New System.Drawing.Point(12, 42)
+        Me.ItemPathLabel.Text = "路径："
         '
-        'TextBox2
+        'ItemPathTextBox
         '
-        Me.TextBox2.Location = New System.Drawing.Point(60, 39)
-        Me.TextBox2.Size = New System.Drawing.Size(300, 21)
-        Me.TextBox2.TabIndex = 1
+        Me.ItemPathTextBox.Location = New System.Drawing.Point(60, 39)
+        Me.ItemPathTextBox.Size = New System.Drawing.Size(300, 21)
+        Me.ItemPathTextBox.TabIndex = 1
         '
-        'Label3
+        'ListFileLabel
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(12, 69)
-        Me.Label3.Text = "文件："
+        Me.ListFileLabel.AutoSize = True
+        Me.ListFileLabel.Location = New System.Drawing.Point(12, 69)
+        Me.ListFileLabel.Text = "文件："
         '
-        'TextBox3
+        'ListFileTextBox
         '
-        Me.TextBox3.Location = New System.Drawing.Point(60, 66)
-        Me.TextBox3.Size = New System.Drawing.Size(300, 21)
-        Me.TextBox3.TabIndex = 2
+        Me.ListFileTextBox.Location = New System.Drawing.Point(60, 66)
+        Me.ListFileTextBox.Size = New System.Drawing.Size(300, 21)
+        Me.ListFileTextBox.TabIndex = 2
         '
-        'Button1
+        'AddButton
         '
-        Me.Button1.Location = New System.Drawing.Point(285, 93)
-        Me.Button1.TabIndex = 3
-        Me.Button1.Text = "添加"
+        Me.AddButton.Location = New System.Drawing.Point(285, 93)
+        Me.AddButton.TabIndex = 3
+        Me.AddButton.Text = "添加"
         '
         'main
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(372, 128)
-        Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.TextBox2)
-        Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.TextBox3)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.TypeNameLabel)
+        Me.Controls.Add(Me.TypeNameTextBox)
+        Me.Controls.Add(Me.ItemPathLabel)
+        Me.Controls.Add(Me.ItemPathTextBox)
+        Me.Controls.Add(Me.ListFileLabel)
+        Me.Controls.Add(Me.ListFileTextBox)
+        Me.Controls.Add(Me.AddButton)
         Me.Text = "华晶桌面图标精灵"
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -1,9 +1,9 @@
 Public Class main
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
         Dim fileno As Integer = FreeFile()
-        FileOpen(fileno, TextBox3.Text, OpenMode.Append)
-        VbFilecreate.main(fileno, TextBox1.Text, TextBox2.Text)
+        FileOpen(fileno, ListFileTextBox.Text, OpenMode.Append)
+        VbFilecreate.main(fileno, TypeNameTextBox.Text, ItemPathTextBox.Text)
         FileClose(fileno)
     End Sub
 

@@ -32,13 +32,13 @@ Public Class JobTests
         Dim list As String = Path.GetTempFileName()
         Using form As New main
             form.Show()
-            form.TextBox3.Text = list
-            form.TextBox1.Text = "Icon"
-            form.TextBox2.Text = "C:\a.ico"
-            form.Button1.PerformClick()
-            form.TextBox1.Text = "Shortcut"
-            form.TextBox2.Text = "D:\图标\b.lnk"
-            form.Button1.PerformClick()
+            form.ListFileTextBox.Text = list
+            form.TypeNameTextBox.Text = "Icon"
+            form.ItemPathTextBox.Text = "C:\a.ico"
+            form.AddButton.PerformClick()
+            form.TypeNameTextBox.Text = "Shortcut"
+            form.ItemPathTextBox.Text = "D:\图标\b.lnk"
+            form.AddButton.PerformClick()
         End Using
         Assert.Equal({"Icon[C:\a.ico]", "Shortcut[D:\图标\b.lnk]"}, File.ReadAllLines(list, System.Text.Encoding.Default))
         File.Delete(list)
