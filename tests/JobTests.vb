@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Reflection
 Imports Xunit
-Imports brimemex
 
 Public Class JobTests
 
